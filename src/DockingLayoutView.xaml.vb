@@ -10,5 +10,14 @@ Partial Public Class DockingLayoutView
         InitializeComponent()
     End Sub
 
+    Private Const LayoutFile As String = "DockLayout.xml"
+
+    Private Sub btnSaveLayout_Click(sender As Object, e As RoutedEventArgs) Handles btnSaveLayout.Click
+        DockControl.Save().Root.Save(LayoutFile)
+    End Sub
+
+    Private Sub btnLoadLayout_Click(sender As Object, e As RoutedEventArgs) Handles btnLoadLayout.Click
+        If IO.File.Exists(LayoutFile) Then DockControl.Load(XElement.Load(LayoutFile))
+    End Sub
 
 End Class

@@ -5,7 +5,7 @@
 Namespace Docking
 
     ''' <summary>
-    ''' Shows its dock groups side by side.
+    ''' Shows its dock groups side by side, and saves and loads where their tab items stand.
     ''' </summary>
     Public Class C1DockControl
         Inherits UniformGrid
@@ -13,6 +13,45 @@ Namespace Docking
         Public Sub New()
             Rows = 1
         End Sub
+
+        ''' <summary>
+        ''' Records each dock group, its tab controls (name, Dock, selected tab) and their tab items by name, in order.
+        ''' </summary>
+        Public Function Save() As C1DockSettings
+            Return New C1DockSettings With {.Root =
+                <Layout><%= From g In Children.OfType(Of C1DockGroup)() Select
+                    <Group Name=<%= g.Name %>><%= From t In g.Children.OfType(Of C1DockTabControl)() Select
+                        <TabControl Name=<%= t.Name %> Dock=<%= t.Dock %> Selected=<%= t.SelectedIndex %>>
+                            <%= From i In t.Items.OfType(Of C1DockTabItem)() Select <Item Name=<%= i.Name %>/> %>
+                        </TabControl> %></Group> %></Layout>}
+        End Function
+
+        ''' <summary>
+        ''' Moves the named tab items into the tab controls that elem records, in that order, and sets Dock and the selected tab back.
+        ''' </summary>
+        Public Function Load(elem As XElement) As C1DockSettings
+            Dim tabs = Children.OfType(Of C1DockGroup)().SelectMany(Function(g) g.Children.OfType(Of C1DockTabControl)()).ToDictionary(Function(t) t.Name)
+            Dim items = tabs.Values.SelectMany(Function(t) t.Items.OfType(Of C1DockTabItem)()).ToDictionary(Function(i) i.Name)
+            For Each t In tabs.Values
+                t.Items.Clear()
+            Next
+            For Each x In elem...<TabControl>
+                Dim t = tabs(x.@Name)
+                For Each i In x.<Item>
+                    t.Items.Add(items(i.@Name))
+                Next
+                t.Dock = [Enum].Parse(Of Dock)(x.@Dock)
+                t.SelectedIndex = CInt(x.@Selected)
+            Next
+            Return New C1DockSettings With {.Root = elem}
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' A saved layout, held in Root.
+    ''' </summary>
+    Public Class C1DockSettings
+        Public Property Root As XElement
     End Class
 
     Public Class C1DockGroup

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Interaction logic for App.xaml
+''' Interaction logic for Application.xaml
 ''' </summary>
 Partial Public Class Application
     Inherits System.Windows.Application

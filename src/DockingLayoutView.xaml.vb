@@ -13,7 +13,7 @@ Partial Public Class DockingLayoutView
     Private Const LayoutFile As String = "DockLayout.xml"
 
     Private Sub btnSaveLayout_Click(sender As Object, e As RoutedEventArgs) Handles btnSaveLayout.Click
-        DockControl.Save().Root.Save(LayoutFile)
+        DockControl.Save().Save(LayoutFile)
     End Sub
 
     Private Sub btnLoadLayout_Click(sender As Object, e As RoutedEventArgs) Handles btnLoadLayout.Click

@@ -17,19 +17,18 @@ Namespace Docking
         ''' <summary>
         ''' Records each dock group, its tab controls (name, Dock, selected tab) and their tab items by name, in order.
         ''' </summary>
-        Public Function Save() As C1DockSettings
-            Return New C1DockSettings With {.Root =
-                <Layout><%= From g In Children.OfType(Of C1DockGroup)() Select
+        Public Function Save() As XElement
+            Return <Layout><%= From g In Children.OfType(Of C1DockGroup)() Select
                     <Group Name=<%= g.Name %>><%= From t In g.Children.OfType(Of C1DockTabControl)() Select
                         <TabControl Name=<%= t.Name %> Dock=<%= t.Dock %> Selected=<%= t.SelectedIndex %>>
                             <%= From i In t.Items.OfType(Of C1DockTabItem)() Select <Item Name=<%= i.Name %>/> %>
-                        </TabControl> %></Group> %></Layout>}
+                        </TabControl> %></Group> %></Layout>
         End Function
 
         ''' <summary>
         ''' Moves the named tab items into the tab controls that elem records, in that order, and sets Dock and the selected tab back.
         ''' </summary>
-        Public Function Load(elem As XElement) As C1DockSettings
+        Public Sub Load(elem As XElement)
             Dim tabs = Children.OfType(Of C1DockGroup)().SelectMany(Function(g) g.Children.OfType(Of C1DockTabControl)()).ToDictionary(Function(t) t.Name)
             Dim items = tabs.Values.SelectMany(Function(t) t.Items.OfType(Of C1DockTabItem)()).ToDictionary(Function(i) i.Name)
             For Each t In tabs.Values
@@ -43,15 +42,7 @@ Namespace Docking
                 t.Dock = [Enum].Parse(Of Dock)(x.@Dock)
                 t.SelectedIndex = CInt(x.@Selected)
             Next
-            Return New C1DockSettings With {.Root = elem}
-        End Function
-    End Class
-
-    ''' <summary>
-    ''' A saved layout, held in Root.
-    ''' </summary>
-    Public Class C1DockSettings
-        Public Property Root As XElement
+        End Sub
     End Class
 
     Public Class C1DockGroup
